@@ -6,6 +6,6 @@ Public Class Class1
   'Enthält die Startup-Routine
     <STAThread()> _
     Public Shared Sub main()
-
+        Application.Run(New Form1())
     End Sub
   End Class

@@ -23,6 +23,11 @@ Public Class Form1
     ''' at startup.
     ''' </summary>
     Private Sub ZwischenErgebnisTimer_Elapsed(ByVal sender As Object, ByVal e As System.Timers.ElapsedEventArgs) Handles ZwischenErgebnisTimer.Elapsed
-
+        Dim term As String = iXSearchControl1.SearchText
+        If term <> IXArchiveSearcherDTC.SearchText Then
+            IXArchiveSearcherDTC.SearchText = term
+            ListBox1.Items.Clear()
+            ListBox1.Items.AddRange(IXArchiveSearcherDTC.Search())
+        End If
     End Sub
 End Class
