@@ -5,7 +5,7 @@ Namespace Global.obsaTecKomponenten_WinControlLib
   Public Class iXSearchControl
     Inherits System.Windows.Forms.UserControl
 
-    Friend WithEvents SearchTextBox As New TextBox With {.Dock = DockStyle.Top}
+    Friend SearchTextBox As New TextBox With {.Dock = DockStyle.Top}
 
     Public Sub New()
       MyBase.New()
